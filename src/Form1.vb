@@ -7,7 +7,16 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         'The grid is read-only; under Mono its empty new-book row would become the current record.
         DataGridView1.AllowUserToAddRows = False
+        For Each dateBox As MaskedTextBox In {DatePurchased, DateBorrowed, DateDue, DateReturned}
+            dateBox.DataBindings("Text").FormattingEnabled = True 'Mono's Binding drops the designer's True, and with it MM/dd/yyyy
+            AddHandler dateBox.DataBindings("Text").Parse, AddressOf DateBox_Parse
+        Next
         LoadBooks()
+    End Sub
+
+    'A date box left blank stands for no date.
+    Private Sub DateBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If Not e.Value.ToString().Any(AddressOf Char.IsDigit) Then e.Value = DBNull.Value
     End Sub
 
     'Fills the books from the database; the grid hears of them once, as a whole (under Mono, told of
@@ -40,5 +49,46 @@ Public Class Form1
 
     Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton5.Click
         Me.Close()
+    End Sub
+
+    Private Sub NewToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NewToolStripButton.Click
+        StudentsBindingSource.CurrencyManager.AddNew() 'moves to the new book, which BindingSource.AddNew does not under Mono
+        TitleTextBox.Focus()
+    End Sub
+
+    Private Sub SaveToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveToolStripButton.Click
+        'Takes the value of the field being typed in (Mono has no Validate; ValidateChildren does it).
+        Me.ValidateChildren()
+        StudentsBindingSource.EndEdit()
+        StudentsTableAdapter.Update(StudentDataSet.Students)
+    End Sub
+
+    Private Sub Delete1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Delete1.Click
+        If Not DeleteBook() Then MsgBox("There is no book to delete.", MsgBoxStyle.Information, "Delete")
+    End Sub
+
+    'Removes the current book from the form and the database; False when there is none.
+    Friend Function DeleteBook() As Boolean
+        If StudentsBindingSource.Current Is Nothing Then Return False
+        StudentsBindingSource.RemoveCurrent()
+        StudentsTableAdapter.Update(StudentDataSet.Students)
+        Return True
+    End Function
+
+    Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton3.Click
+        Dim current As DataRowView = CType(StudentsBindingSource.Current, DataRowView)
+        StudentsBindingSource.CancelEdit()
+        If current IsNot Nothing AndAlso current.Row.RowState <> DataRowState.Detached Then current.Row.RejectChanges()
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton2.Click
+        StudentsBindingSource.Sort = "Title"
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton1.Click
+        StudentsBindingSource.CancelEdit()
+        StudentsBindingSource.RemoveFilter()
+        StudentsBindingSource.RemoveSort()
+        LoadBooks()
     End Sub
 End Class
