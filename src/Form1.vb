@@ -7,6 +7,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         'The grid is read-only; under Mono its empty new-book row would become the current record.
         DataGridView1.AllowUserToAddRows = False
+        ToolStripTextBox1.TextBox.MinimumSize = New Size(130, 0) 'Mono lays the search box out zero pixels wide
         For Each dateBox As MaskedTextBox In {DatePurchased, DateBorrowed, DateDue, DateReturned}
             dateBox.DataBindings("Text").FormattingEnabled = True 'Mono's Binding drops the designer's True, and with it MM/dd/yyyy
             AddHandler dateBox.DataBindings("Text").Parse, AddressOf DateBox_Parse
@@ -90,5 +91,26 @@ Public Class Form1
         StudentsBindingSource.RemoveFilter()
         StudentsBindingSource.RemoveSort()
         LoadBooks()
+    End Sub
+
+    Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton6.Click
+        If ToolStripTextBox1.Text.Trim() = "" Then
+            MsgBox("Please type a title, author or ISBN to search for.", MsgBoxStyle.Information, "Search Books")
+        ElseIf SearchBooks(ToolStripTextBox1.Text.Trim()) = 0 Then
+            MsgBox("No book was found for """ & ToolStripTextBox1.Text.Trim() & """.", MsgBoxStyle.Information, "Search Books")
+        End If
+    End Sub
+
+    'Shows only the books whose Title, Author or ISBN holds the text (in any case); returns how many.
+    Friend Function SearchBooks(ByVal text As String) As Integer
+        Dim quoted As String = text.Replace("'", "''")
+        StudentsBindingSource.MoveFirst() 'the first match follows; under Mono a position past the matches would fail
+        StudentsBindingSource.Filter = String.Format("Title LIKE '%{0}%' OR Author LIKE '%{0}%' OR ISBN LIKE '%{0}%'", quoted)
+        Return StudentsBindingSource.Count
+    End Function
+
+    Private Sub ToolStripButton8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton8.Click
+        ToolStripTextBox1.Text = ""
+        StudentsBindingSource.RemoveFilter()
     End Sub
 End Class
