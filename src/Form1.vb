@@ -7,6 +7,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         'The grid is read-only; under Mono its empty new-book row would become the current record.
         DataGridView1.AllowUserToAddRows = False
+        Me.AutoSize = False 'under Mono the auto-sized window shrinks at every layout, the grid with it
         ToolStripTextBox1.TextBox.MinimumSize = New Size(130, 0) 'Mono lays the search box out zero pixels wide
         For Each dateBox As MaskedTextBox In {DatePurchased, DateBorrowed, DateDue, DateReturned}
             dateBox.DataBindings("Text").FormattingEnabled = True 'Mono's Binding drops the designer's True, and with it MM/dd/yyyy
