@@ -114,4 +114,32 @@ Public Class Form1
         ToolStripTextBox1.Text = ""
         StudentsBindingSource.RemoveFilter()
     End Sub
+
+    Private Sub StudentsBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles StudentsBindingSource.CurrentChanged
+        btnLoadPhoto.Enabled = StudentsBindingSource.Current IsNot Nothing
+        ShowCover()
+    End Sub
+
+    'Shows the current book's picture, or an empty box where it has none or its file is gone.
+    Private Sub ShowCover()
+        Dim file As String = ""
+        If StudentsBindingSource.Current IsNot Nothing Then file = CType(StudentsBindingSource.Current, DataRowView)("PictureFile").ToString()
+        picItem.Image = If(file <> "" AndAlso IO.File.Exists(file), Image.FromFile(file), Nothing)
+    End Sub
+
+    Private Sub btnLoadPhoto_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLoadPhoto.Click
+        dlgOpen.Filter = "Image files (*.jpg;*.jpeg;*.png;*.bmp;*.gif)|*.jpg;*.jpeg;*.png;*.bmp;*.gif"
+        If dlgOpen.ShowDialog() = DialogResult.OK Then SetCover(dlgOpen.FileName)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        SetCover("")
+    End Sub
+
+    'Puts the picture file's full path (or no picture) into the current book and shows it.
+    Friend Sub SetCover(ByVal file As String)
+        lblPhotoFile.Text = If(file = "", "", IO.Path.GetFullPath(file))
+        lblPhotoFile.DataBindings("Text").WriteValue()
+        ShowCover()
+    End Sub
 End Class
