@@ -1,4 +1,8 @@
 Public Class Form1
+    Friend WithEvents ReportDocument As New Printing.PrintDocument()
+    Private ReadOnly ReportFont As New Font("Arial", 10)
+    Private reportText As List(Of String())
+    Friend ReportLinesPrinted As Integer
 
     Public Sub New()
         InitializeComponent()
@@ -141,5 +145,51 @@ Public Class Form1
         lblPhotoFile.Text = If(file = "", "", IO.Path.GetFullPath(file))
         lblPhotoFile.DataBindings("Text").WriteValue()
         ShowCover()
+    End Sub
+
+    Private Sub PrintToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintToolStripButton.Click
+        Using preview As New PrintPreviewDialog()
+            preview.Document = ReportDocument
+            preview.Size = New Size(850, 700)
+            'Mono's preview has a print button that prints nothing (and leaves its preview controller on the document)
+            For Each bar As ToolBar In preview.Controls.OfType(Of ToolBar)()
+                AddHandler bar.ButtonClick, Sub(bs, be) If Equals(be.Button.Tag, 0) Then PrintReport()
+            Next
+            preview.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub PrintReport()
+        ReportDocument.PrintController = New Printing.StandardPrintController()
+        ReportDocument.Print()
+    End Sub
+
+    'The report: its title line, then Title, Author, ISBN, Category and Status of each book.
+    Friend Function ReportLines() As List(Of String())
+        Dim lines As New List(Of String()) From {New String() {"EasyBookTrac book list, " & Today.ToString("MM/dd/yyyy")}}
+        For Each book As DataRowView In StudentsBindingSource.List
+            lines.Add({book("Title").ToString(), book("Author").ToString(), book("ISBN").ToString(), book("Category").ToString(), book("Onloan").ToString()})
+        Next
+        Return lines
+    End Function
+
+    Private Sub ReportDocument_BeginPrint(ByVal sender As Object, ByVal e As Printing.PrintEventArgs) Handles ReportDocument.BeginPrint
+        reportText = ReportLines()
+        ReportLinesPrinted = 0
+    End Sub
+
+    Private Sub ReportDocument_PrintPage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs) Handles ReportDocument.PrintPage
+        Dim lineHeight As Single = ReportFont.GetHeight(e.Graphics) * 1.5F
+        Dim columnWidth As Single = e.MarginBounds.Width / 5.0F
+        Dim y As Single = e.MarginBounds.Top
+        Do While ReportLinesPrinted < reportText.Count AndAlso y + lineHeight <= e.MarginBounds.Bottom
+            Dim cells As String() = reportText(ReportLinesPrinted)
+            For column As Integer = 0 To cells.Length - 1
+                e.Graphics.DrawString(cells(column), ReportFont, Brushes.Black, e.MarginBounds.Left + column * columnWidth, y)
+            Next
+            y += lineHeight
+            ReportLinesPrinted += 1
+        Loop
+        e.HasMorePages = ReportLinesPrinted < reportText.Count
     End Sub
 End Class
