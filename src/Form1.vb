@@ -192,4 +192,22 @@ Public Class Form1
         Loop
         e.HasMorePages = ReportLinesPrinted < reportText.Count
     End Sub
+
+    Private Sub ToolStripButton12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton12.Click
+        Using dialog As New SaveFileDialog() With {.Filter = "Excel workbook (*.xlsx)|*.xlsx", .FileName = "books.xlsx"}
+            If dialog.ShowDialog() = DialogResult.OK Then
+                ExportBooks(dialog.FileName)
+                MsgBox("The books were exported to " & dialog.FileName, MsgBoxStyle.Information, "Export")
+            End If
+        End Using
+    End Sub
+
+    'Writes all books to an Excel workbook: a header row of the column names, then one row a book.
+    Friend Sub ExportBooks(ByVal file As String)
+        IO.File.Delete(file)
+        Using workbook As New OfficeOpenXml.ExcelPackage(New IO.FileInfo(file))
+            workbook.Workbook.Worksheets.Add("Books").Cells("A1").LoadFromDataTable(StudentDataSet.Students, True)
+            workbook.Save()
+        End Using
+    End Sub
 End Class
