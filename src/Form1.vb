@@ -25,9 +25,11 @@ Public Class Form1
         If Not e.Value.ToString().Any(AddressOf Char.IsDigit) Then e.Value = DBNull.Value
     End Sub
 
-    'Fills the books from the database; the grid hears of them once, as a whole (under Mono, told of
-    'each book as it is read, the grid loses count of its rows).
+    'Fills the books from the database at the first book; the grid hears of them once, as a whole (under
+    'Mono, told of each book as it is read, the grid loses count of its rows; a position past the new
+    'books would fail).
     Friend Sub LoadBooks()
+        StudentsBindingSource.MoveFirst()
         StudentsBindingSource.RaiseListChangedEvents = False
         Me.StudentsTableAdapter.Fill(Me.StudentDataSet.Students)
         StudentsBindingSource.RaiseListChangedEvents = True
@@ -209,5 +211,36 @@ Public Class Form1
             workbook.Workbook.Worksheets.Add("Books").Cells("A1").LoadFromDataTable(StudentDataSet.Students, True)
             workbook.Save()
         End Using
+    End Sub
+
+    Private Sub ToolStripButton10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton10.Click
+        If Not IO.File.Exists(StudentsTableAdapter.DatabasePath) Then
+            MsgBox("There is nothing to back up yet: no book has been saved.", MsgBoxStyle.Information, "Backup Database")
+            Return
+        End If
+        Using dialog As New SaveFileDialog() With {.Filter = "Database backup (*.xml)|*.xml", .FileName = "student-backup-" & Today.ToString("yyyy-MM-dd") & ".xml"}
+            If dialog.ShowDialog() = DialogResult.OK AndAlso BackupDatabase(dialog.FileName) Then
+                MsgBox("The database was backed up to " & dialog.FileName, MsgBoxStyle.Information, "Backup Database")
+            End If
+        End Using
+    End Sub
+
+    'Copies the database file to the backup file; False when there is no database file yet.
+    Friend Function BackupDatabase(ByVal backup As String) As Boolean
+        If Not IO.File.Exists(StudentsTableAdapter.DatabasePath) Then Return False
+        IO.File.Copy(StudentsTableAdapter.DatabasePath, backup, True)
+        Return True
+    End Function
+
+    Private Sub ToolStripButton11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton11.Click
+        OpenFileDialog1.Filter = "Database backup (*.xml)|*.xml"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then RestoreDatabase(OpenFileDialog1.FileName)
+    End Sub
+
+    'Puts the backup in place of the database file and shows its books.
+    Friend Sub RestoreDatabase(ByVal backup As String)
+        IO.File.Copy(backup, StudentsTableAdapter.DatabasePath, True)
+        StudentsBindingSource.CancelEdit()
+        LoadBooks()
     End Sub
 End Class
