@@ -243,4 +243,32 @@ Public Class Form1
         StudentsBindingSource.CancelEdit()
         LoadBooks()
     End Sub
+
+    Private Sub ToolStripButton15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton15.Click
+        SetWebsiteLink(InputBox("Address of your favorite website:", "Edit Website Link", My.Settings.WebsiteLink))
+    End Sub
+
+    'Stores the address as the favorite website, kept across restarts; an empty one keeps the old address.
+    Friend Sub SetWebsiteLink(ByVal address As String)
+        If address.Trim() = "" Then Return
+        My.Settings.WebsiteLink = address.Trim()
+        My.Settings.Save()
+    End Sub
+
+    Private Sub ToolStripButton7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton7.Click
+        If Not OpenFavoriteWebsite() Then
+            MsgBox("No favorite website is stored yet: set one with Edit Website Link.", MsgBoxStyle.Information, "Favorite Website")
+        End If
+    End Sub
+
+    'Opens the stored address in the desktop's browser; False when none is stored.
+    Friend Function OpenFavoriteWebsite() As Boolean
+        If My.Settings.WebsiteLink = "" Then Return False
+        Try
+            Process.Start(My.Settings.WebsiteLink)
+        Catch ex As ComponentModel.Win32Exception
+            Process.Start("xdg-open", My.Settings.WebsiteLink) 'Mono 6 finds xdg-open for a web address, then fails to start it
+        End Try
+        Return True
+    End Function
 End Class
