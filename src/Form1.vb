@@ -271,4 +271,20 @@ Public Class Form1
         End Try
         Return True
     End Function
+
+    Private Sub ToolStripButton4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton4.Click
+        MsgBox("Add starts a new book; Save keeps all books; Delete removes the book shown; Cancel drops its unsaved changes." & vbCrLf &
+               "Sort orders the books by title; Reset Record reloads the saved books." & vbCrLf &
+               "|< First, < Previous, Next > and Last >| move through the books." & vbCrLf &
+               "Report and View previews and prints the book list; Export writes it to an Excel file." & vbCrLf &
+               "Search shows the books whose title, author or ISBN holds the text; Clear shows all again." & vbCrLf &
+               "Favorite Website opens your website; Edit Website Link sets its address." & vbCrLf &
+               "Backup Database copies the books to a file; Restore Database brings such a copy back.",
+               MsgBoxStyle.Information, "EasyBookTrac Help")
+    End Sub
+
+    Private Sub ToolStripButton9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton9.Click
+        MsgBox("EasyBookTrac" & vbCrLf & "Version " & GetType(Form1).Assembly.GetName().Version.ToString() & vbCrLf &
+               "Keeps your personal book collection.", MsgBoxStyle.Information, "About EasyBookTrac")
+    End Sub
 End Class
