@@ -101,10 +101,11 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton6.Click
-        If ToolStripTextBox1.Text.Trim() = "" Then
+        Dim text As String = ToolStripTextBox1.Text.Trim()
+        If text = "" Then
             MsgBox("Please type a title, author or ISBN to search for.", MsgBoxStyle.Information, "Search Books")
-        ElseIf SearchBooks(ToolStripTextBox1.Text.Trim()) = 0 Then
-            MsgBox("No book was found for """ & ToolStripTextBox1.Text.Trim() & """.", MsgBoxStyle.Information, "Search Books")
+        ElseIf SearchBooks(text) = 0 Then
+            MsgBox("No book was found for """ & text & """.", MsgBoxStyle.Information, "Search Books")
         End If
     End Sub
 
