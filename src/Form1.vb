@@ -205,11 +205,15 @@ Public Class Form1
         End Using
     End Sub
 
-    'Writes all books to an Excel workbook: a header row of the column names, then one row a book.
+    'Writes all books to an Excel workbook: a header row of the column names, then one row a book, dates as the form shows them.
     Friend Sub ExportBooks(ByVal file As String)
         IO.File.Delete(file)
         Using workbook As New OfficeOpenXml.ExcelPackage(New IO.FileInfo(file))
-            workbook.Workbook.Worksheets.Add("Books").Cells("A1").LoadFromDataTable(StudentDataSet.Students, True)
+            Dim sheet As OfficeOpenXml.ExcelWorksheet = workbook.Workbook.Worksheets.Add("Books")
+            sheet.Cells("A1").LoadFromDataTable(StudentDataSet.Students, True)
+            For Each column As DataColumn In StudentDataSet.Students.Columns
+                If column.DataType Is GetType(Date) Then sheet.Column(column.Ordinal + 1).Style.Numberformat.Format = "MM/dd/yyyy"
+            Next
             workbook.Save()
         End Using
     End Sub

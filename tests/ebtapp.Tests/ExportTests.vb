@@ -1,7 +1,9 @@
 Public Class ExportTests
     <Fact>
     Sub ExportWritesAHeaderRowAndOneRowPerBook()
-        WriteBooks("Dune", "Emma")
+        Dim books As studentDataSet = WriteBooks("Dune", "Emma")
+        books.Students.Rows(0)("DatePurchased") = #3/15/2020#
+        Call New StudentsTableAdapter().Update(books.Students)
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ebtapp-books.xlsx")
         Using form As Form1 = OpenForm()
             form.ExportBooks(file)
@@ -16,6 +18,8 @@ Public Class ExportTests
             Assert.Equal("Emma", sheet.Cells("B3").Text)
             Assert.Equal("Author of Emma", sheet.Cells("C3").Text)
             Assert.Equal("", sheet.Cells("B4").Text)
+            Assert.Equal("03/15/2020", sheet.Cells("K2").Text)
+            Assert.Equal("", sheet.Cells("K3").Text)
         End Using
     End Sub
 End Class
