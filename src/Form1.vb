@@ -182,13 +182,20 @@ Public Class Form1
     End Sub
 
     Private Sub ReportDocument_PrintPage(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs) Handles ReportDocument.PrintPage
-        Dim lineHeight As Single = ReportFont.GetHeight(e.Graphics) * 1.5F
-        Dim columnWidth As Single = e.MarginBounds.Width / 5.0F
+        'Mono's printer page draws in points, while its bounds are in hundredths of an inch (set, not scaled: its pages share one Graphics)
+        If TypeOf ReportDocument.PrintController Is Printing.StandardPrintController Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+        Dim lineHeight As Single = ReportFont.GetHeight(100) * 1.5F 'in hundredths of an inch, on the preview and the printer alike
         Dim y As Single = e.MarginBounds.Top
         Do While ReportLinesPrinted < reportText.Count AndAlso y + lineHeight <= e.MarginBounds.Bottom
             Dim cells As String() = reportText(ReportLinesPrinted)
+            Dim columnWidth As Single = e.MarginBounds.Width / cells.Length 'five columns; the title line is one across the page
             For column As Integer = 0 To cells.Length - 1
-                e.Graphics.DrawString(cells(column), ReportFont, Brushes.Black, e.MarginBounds.Left + column * columnWidth, y)
+                'Each cell is cut to its column (Mono's printer page prints nothing drawn into a rectangle or clip)
+                Dim cell As String = cells(column)
+                Do While e.Graphics.MeasureString(cell, ReportFont).Width > columnWidth
+                    cell = cell.Remove(cell.Length - 1)
+                Loop
+                e.Graphics.DrawString(cell, ReportFont, Brushes.Black, e.MarginBounds.Left + column * columnWidth, y)
             Next
             y += lineHeight
             ReportLinesPrinted += 1

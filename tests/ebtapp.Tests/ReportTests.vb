@@ -22,6 +22,30 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Sub ReportCutsACellThatIsWiderThanItsColumn()
+        Dim books As studentDataSet = WriteBooks(New String("W"c, 60))
+        books.Students.Rows(0)("Author") = ""
+        Call New StudentsTableAdapter().Update(books.Students)
+        Using form As Form1 = OpenForm()
+            Dim preview As New Drawing.Printing.PreviewPrintController()
+            form.ReportDocument.PrintController = preview
+            form.ReportDocument.Print()
+            Dim page As New Drawing.Bitmap(preview.GetPreviewPageInfo()(0).Image)
+            Dim settings As Drawing.Printing.PageSettings = form.ReportDocument.DefaultPageSettings
+            Dim scale As Double = page.Width / settings.PaperSize.Width
+            Dim columnEnd As Integer = CInt((settings.Margins.Left + (settings.PaperSize.Width - settings.Margins.Left - settings.Margins.Right) / 5) * scale)
+            Dim rightmostInk As Integer = 0
+            'the book's line, below the title line: its title ends within the first column, the other columns are blank
+            For y As Integer = CInt((settings.Margins.Top + 20) * scale) To CInt((settings.Margins.Top + 60) * scale)
+                For x As Integer = 0 To page.Width - 1
+                    If page.GetPixel(x, y).GetBrightness() < 0.5 Then rightmostInk = Math.Max(rightmostInk, x)
+                Next
+            Next
+            Assert.InRange(rightmostInk, 1, columnEnd)
+        End Using
+    End Sub
+
+    <Fact>
     Sub ReportWithNoBooksIsTheTitleLineAlone()
         WriteBooks()
         Using form As Form1 = OpenForm()
