@@ -1,16 +1,16 @@
 Public Class ReportTests
-    Private Shared Function PrintPages(ByVal form As Form1) As Integer
+    Private Shared Function PrintPages(ByVal form As Form1) As Drawing.Printing.PreviewPageInfo()
         Dim preview As New Drawing.Printing.PreviewPrintController()
         form.ReportDocument.PrintController = preview
         form.ReportDocument.Print()
-        Return preview.GetPreviewPageInfo().Length
+        Return preview.GetPreviewPageInfo()
     End Function
 
     <Fact>
     Sub ReportOfSixtyBooksRunsOntoMorePagesPrintingEveryTitleOnce()
         WriteBooks(Enumerable.Range(1, 60).Select(Function(n) "Book " & n).ToArray())
         Using form As Form1 = OpenForm()
-            Assert.True(PrintPages(form) > 1)
+            Assert.True(PrintPages(form).Length > 1)
             Dim lines As List(Of String()) = form.ReportLines()
             Assert.Equal(lines.Count, form.ReportLinesPrinted)
             Assert.StartsWith("EasyBookTrac book list", lines(0)(0))
@@ -27,10 +27,7 @@ Public Class ReportTests
         books.Students.Rows(0)("Author") = ""
         Call New StudentsTableAdapter().Update(books.Students)
         Using form As Form1 = OpenForm()
-            Dim preview As New Drawing.Printing.PreviewPrintController()
-            form.ReportDocument.PrintController = preview
-            form.ReportDocument.Print()
-            Dim page As New Drawing.Bitmap(preview.GetPreviewPageInfo()(0).Image)
+            Dim page As New Drawing.Bitmap(PrintPages(form)(0).Image)
             Dim settings As Drawing.Printing.PageSettings = form.ReportDocument.DefaultPageSettings
             Dim scale As Double = page.Width / settings.PaperSize.Width
             Dim columnEnd As Integer = CInt((settings.Margins.Left + (settings.PaperSize.Width - settings.Margins.Left - settings.Margins.Right) / 5) * scale)
@@ -49,7 +46,7 @@ Public Class ReportTests
     Sub ReportWithNoBooksIsTheTitleLineAlone()
         WriteBooks()
         Using form As Form1 = OpenForm()
-            Assert.Equal(1, PrintPages(form))
+            Assert.Equal(1, PrintPages(form).Length)
             Assert.Equal(1, form.ReportLinesPrinted)
         End Using
     End Sub
