@@ -1042,7 +1042,7 @@ Partial Class Form1
         Me.Category.BackColor = System.Drawing.SystemColors.Window
         Me.Category.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StudentsBindingSource, "Category", True))
         Me.Category.FormattingEnabled = True
-        Me.Category.Items.AddRange(New Object() {"Animals  ", "Art and Architecture  ", "Biographies and Memoirs ", "Business and Finance  ", "Children's Books  ", "Computers and Internet  ", "Cooking, Food and Wine  ", "Disability-Related  ", "Entertainment", "Health, Mind and Body  ", "History", "Home and Garden ", "Literature and Fiction  ", "Military  ", "Mystery and Thrillers", "Nonfiction  ", "Outdoors and Nature ", "Parenting and Family  ", "Poetry  ", "Professional and Technical  ", "Reference  ", "Religion and Spirituality  ", "Romance  Science  ", "Science", "Science Fiction and Fantasy ", "Self-Help  ", "Sports    ", "Textbooks and Educational ", "Travel  ", "Westerns"})
+        Me.Category.Items.AddRange(New Object() {"Animals  ", "Art and Architecture  ", "Biographies and Memoirs ", "Business and Finance  ", "Children's Books  ", "Computers and Internet  ", "Cooking, Food and Wine  ", "Disability-Related  ", "Entertainment", "Health, Mind and Body  ", "History", "Home and Garden ", "Literature and Fiction  ", "Military  ", "Mystery and Thrillers", "Nonfiction  ", "Outdoors and Nature ", "Parenting and Family  ", "Poetry  ", "Professional and Technical  ", "Reference  ", "Religion and Spirituality  ", "Romance  ", "Science", "Science Fiction and Fantasy ", "Self-Help  ", "Sports    ", "Textbooks and Educational ", "Travel  ", "Westerns"})
         Me.Category.Location = New System.Drawing.Point(87, 88)
         Me.Category.Name = "Category"
         Me.Category.Size = New System.Drawing.Size(310, 21)
@@ -1096,7 +1096,7 @@ Partial Class Form1
         Me.Edition.BackColor = System.Drawing.SystemColors.Window
         Me.Edition.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StudentsBindingSource, "Edition", True))
         Me.Edition.FormattingEnabled = True
-        Me.Edition.Items.AddRange(New Object() {"1st", "2nd", "3rd", "4th", "5th", "6th", "7th", "8th", "9th", "10th", "11th", "12th", "13th", "14th", "15th", "16th", "17th", "18th", "19th", "20th", "21th", "22th", "23th", "24th", "25th", "26th", "27th", "28th", "29th", "30th", "31th", "32th", "33th", "34th", "35th"})
+        Me.Edition.Items.AddRange(New Object() {"1st", "2nd", "3rd", "4th", "5th", "6th", "7th", "8th", "9th", "10th", "11th", "12th", "13th", "14th", "15th", "16th", "17th", "18th", "19th", "20th", "21st", "22nd", "23rd", "24th", "25th", "26th", "27th", "28th", "29th", "30th", "31st", "32nd", "33rd", "34th", "35th"})
         Me.Edition.Location = New System.Drawing.Point(87, 220)
         Me.Edition.Name = "Edition"
         Me.Edition.Size = New System.Drawing.Size(99, 21)
