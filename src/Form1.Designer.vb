@@ -23,7 +23,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim DatePurchasedLabel As System.Windows.Forms.Label
-        Dim LoanerLabel As System.Windows.Forms.Label
+        Dim TotalPagesLabel As System.Windows.Forms.Label
         Dim PurchasePriceLabel As System.Windows.Forms.Label
         Dim AcquiredFromLabel As System.Windows.Forms.Label
         Dim BookTypeLabel As System.Windows.Forms.Label
@@ -174,7 +174,7 @@ Partial Class Form1
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.StudentsTableAdapter = New ebtapp.studentDataSetTableAdapters.StudentsTableAdapter()
         DatePurchasedLabel = New System.Windows.Forms.Label()
-        LoanerLabel = New System.Windows.Forms.Label()
+        TotalPagesLabel = New System.Windows.Forms.Label()
         PurchasePriceLabel = New System.Windows.Forms.Label()
         AcquiredFromLabel = New System.Windows.Forms.Label()
         BookTypeLabel = New System.Windows.Forms.Label()
@@ -222,14 +222,14 @@ Partial Class Form1
         DatePurchasedLabel.TabIndex = 26
         DatePurchasedLabel.Text = "Date Purchased:"
         '
-        'LoanerLabel
+        'TotalPagesLabel
         '
-        LoanerLabel.AutoSize = True
-        LoanerLabel.Location = New System.Drawing.Point(11, 69)
-        LoanerLabel.Name = "LoanerLabel"
-        LoanerLabel.Size = New System.Drawing.Size(67, 13)
-        LoanerLabel.TabIndex = 28
-        LoanerLabel.Text = "Total Pages:"
+        TotalPagesLabel.AutoSize = True
+        TotalPagesLabel.Location = New System.Drawing.Point(11, 69)
+        TotalPagesLabel.Name = "TotalPagesLabel"
+        TotalPagesLabel.Size = New System.Drawing.Size(67, 13)
+        TotalPagesLabel.TabIndex = 28
+        TotalPagesLabel.Text = "Total Pages:"
         '
         'PurchasePriceLabel
         '
@@ -1293,7 +1293,7 @@ Partial Class Form1
         Me.SplitContainer2.Panel2.Controls.Add(AcquiredFromLabel)
         Me.SplitContainer2.Panel2.Controls.Add(Me.CurrentValue)
         Me.SplitContainer2.Panel2.Controls.Add(CurrentValueLabel)
-        Me.SplitContainer2.Panel2.Controls.Add(LoanerLabel)
+        Me.SplitContainer2.Panel2.Controls.Add(TotalPagesLabel)
         Me.SplitContainer2.Panel2.Controls.Add(Me.TotalPages)
         Me.SplitContainer2.Panel2.Controls.Add(PurchasePriceLabel)
         Me.SplitContainer2.Panel2.Controls.Add(Me.PurchasePrice)
