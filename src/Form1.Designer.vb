@@ -334,7 +334,7 @@ Partial Class Form1
         '
         CurrentValueLabel.AutoSize = True
         CurrentValueLabel.Location = New System.Drawing.Point(11, 226)
-        CurrentValueLabel.Name = "Label2"
+        CurrentValueLabel.Name = "CurrentValueLabel"
         CurrentValueLabel.Size = New System.Drawing.Size(74, 13)
         CurrentValueLabel.TabIndex = 70
         CurrentValueLabel.Text = "Current Value:"
@@ -389,11 +389,11 @@ Partial Class Form1
         '
         TitleLabel.AutoSize = True
         TitleLabel.Location = New System.Drawing.Point(5, 11)
-        TitleLabel.Name = "Label3"
+        TitleLabel.Name = "TitleLabel"
         TitleLabel.Size = New System.Drawing.Size(30, 13)
         TitleLabel.TabIndex = 3
         TitleLabel.Text = "Title:"
-        AddHandler TitleLabel.Click, New System.EventHandler(AddressOf Me.Label3_Click_1)
+        AddHandler TitleLabel.Click, New System.EventHandler(AddressOf Me.TitleLabel_Click)
         '
         'StudentsBindingNavigator
         '

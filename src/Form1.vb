@@ -36,7 +36,7 @@ Public Class Form1
         StudentsBindingSource.ResetBindings(False)
     End Sub
 
-    Private Sub Label3_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TitleLabel_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
     Private Sub ToolStripLabel1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripLabel1.Click
